@@ -1,0 +1,38 @@
+using System;
+using System.Runtime.InteropServices;
+using System.Runtime.InteropServices.ComTypes;
+using IConnectionPoint = System.Runtime.InteropServices.ComTypes.IConnectionPoint;
+
+namespace TeeChart5VBCtl
+{
+	internal sealed class __TeeChartFrm_EventProvider : __TeeChartFrm_Event, IDisposable
+	{
+		private IConnectionPointContainer m_ConnectionPointContainer;
+		private System.Collections.ArrayList m_aEventSinkHelpers;
+		private IConnectionPoint m_ConnectionPoint;
+
+		private void Init()
+		{
+			System.Runtime.InteropServices.ComTypes.IConnectionPoint tp = null;
+			// FindConnectionPoint takes the IID of the outgoing interface, passed by ref as its
+			// signature requires.
+			System.Guid tmp = new System.Guid(new byte[] { 165, 222, 124, 169, 140, 36, 214, 17, 149, 157, 0, 96, 8, 167, 238, 212 });
+			m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out tp);
+			m_ConnectionPoint = (IConnectionPoint) tp;
+			// The sink list is created here, so it is null until Init runs.
+			m_aEventSinkHelpers = new System.Collections.ArrayList();
+		}
+
+		public __TeeChartFrm_EventProvider(Object obj)
+		{
+			// The cast throws InvalidCastException if obj is not a connection point container.
+			m_ConnectionPointContainer = (IConnectionPointContainer) obj;
+		}
+
+		public void Dispose()
+		{
+			Finalize();
+			GC.SuppressFinalize(this);
+		}
+	}
+}
