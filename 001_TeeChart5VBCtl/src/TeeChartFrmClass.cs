@@ -16,6 +16,8 @@ namespace TeeChart5VBCtl
         /// These DispIds must equal those on _TeeChartFrm, because late-bound calls are routed by
         /// them.
         /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60090004)]
+        public virtual extern void set_SaveFile([In, MarshalAs(UnmanagedType.BStr)] string filepath, [In, MarshalAs(UnmanagedType.BStr)] string param0);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60090005)]
         public virtual extern void MySaveToFile([In, MarshalAs(UnmanagedType.BStr)] string Filepath, [MarshalAs(UnmanagedType.BStr), In] string Filename);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60090006)]

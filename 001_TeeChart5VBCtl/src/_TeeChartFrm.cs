@@ -12,6 +12,8 @@ namespace TeeChart5VBCtl
     [ComImport, TypeLibType(TypeLibTypeFlags.FOleAutomation | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FNonExtensible), Guid("A97CDEA3-248C-11D6-959D-006008A7EED4")]
     public interface _TeeChartFrm
     {
+        [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60090004)]
+        void set_SaveFile([MarshalAs(UnmanagedType.BStr), In] string filepath, [MarshalAs(UnmanagedType.BStr), In] string param0);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60090005)]
         void MySaveToFile([MarshalAs(UnmanagedType.BStr), In] string Filepath, [MarshalAs(UnmanagedType.BStr), In] string Filename);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60090006)]

@@ -29,6 +29,29 @@ namespace TeeChart5VBCtl
 			m_ConnectionPointContainer = (IConnectionPointContainer) obj;
 		}
 
+		public void Finalize()
+		{
+			System.Threading.Monitor.Enter(this);
+			try
+			{
+				// Without Init there is no connection point, and the sink list is still null.
+				if (m_ConnectionPoint != null)
+				{
+					foreach (__TeeChartFrm_SinkHelper sinkHelper in m_aEventSinkHelpers)
+					{
+						m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+					}
+					m_aEventSinkHelpers = null;
+					Marshal.ReleaseComObject(m_ConnectionPoint);
+					m_ConnectionPoint = null;
+				}
+			}
+			finally
+			{
+				System.Threading.Monitor.Exit(this);
+			}
+		}
+
 		public void Dispose()
 		{
 			Finalize();
