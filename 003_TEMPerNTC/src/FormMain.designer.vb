@@ -1,6 +1,26 @@
 Partial Class FormMain
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: 以下过程是 Windows 窗体设计器所必需的
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1893,4 +1913,162 @@ Partial Class FormMain
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents RestoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents gboxInner As System.Windows.Forms.GroupBox
+    Friend WithEvents Lab_AV As System.Windows.Forms.Label
+    Friend WithEvents Lab_min As System.Windows.Forms.Label
+    Friend WithEvents Lab_max As System.Windows.Forms.Label
+    Friend WithEvents LabInnerTemp As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Timer_sensor As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RB_stop As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_read As System.Windows.Forms.RadioButton
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents No As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents timer As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Temp As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents note As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabLog As System.Windows.Forms.TabPage
+    Friend WithEvents gboxRecordFile As System.Windows.Forms.GroupBox
+    Friend WithEvents rabStopRecordingFile As System.Windows.Forms.RadioButton
+    Friend WithEvents rabRecordingFile As System.Windows.Forms.RadioButton
+    Friend WithEvents gboxShowTable As System.Windows.Forms.GroupBox
+    Friend WithEvents rabShowtTble As System.Windows.Forms.RadioButton
+    Friend WithEvents rabStopShowTable As System.Windows.Forms.RadioButton
+    Friend WithEvents gboxReadInerval As System.Windows.Forms.GroupBox
+    Friend WithEvents NUD_record As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gboxLogMode As System.Windows.Forms.GroupBox
+    Friend WithEvents rabLogManual As System.Windows.Forms.RadioButton
+    Friend WithEvents rabLogAuto As System.Windows.Forms.RadioButton
+    Friend WithEvents tabEmail As System.Windows.Forms.TabPage
+    Friend WithEvents btnSaveMailSetting As System.Windows.Forms.Button
+    Friend WithEvents gboxEmail As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxEmailAlarm As System.Windows.Forms.GroupBox
+    Friend WithEvents btnEAlarmSave As System.Windows.Forms.Button
+    Friend WithEvents labEAlarmLower As System.Windows.Forms.Label
+    Friend WithEvents labEAlarmUpper As System.Windows.Forms.Label
+    Friend WithEvents txtEALower As System.Windows.Forms.TextBox
+    Friend WithEvents txtEAUpper As System.Windows.Forms.TextBox
+    Friend WithEvents gboxSendCondition As System.Windows.Forms.GroupBox
+    Friend WithEvents labSendAlarm As System.Windows.Forms.RadioButton
+    Friend WithEvents rabSendserial As System.Windows.Forms.RadioButton
+    Friend WithEvents gboxSendMail As System.Windows.Forms.GroupBox
+    Friend WithEvents chbAutoTest As System.Windows.Forms.CheckBox
+    Friend WithEvents labMailPassword As System.Windows.Forms.Label
+    Friend WithEvents labMailUserName As System.Windows.Forms.Label
+    Friend WithEvents labMailEmail As System.Windows.Forms.Label
+    Friend WithEvents labMailHost As System.Windows.Forms.Label
+    Friend WithEvents TBpassword As System.Windows.Forms.TextBox
+    Friend WithEvents TBname As System.Windows.Forms.TextBox
+    Friend WithEvents TBemail As System.Windows.Forms.TextBox
+    Friend WithEvents TBhost As System.Windows.Forms.TextBox
+    Friend WithEvents gboxMailSendSuccess As System.Windows.Forms.GroupBox
+    Friend WithEvents labOkError As System.Windows.Forms.Label
+    Friend WithEvents gboxReceiveMail As System.Windows.Forms.GroupBox
+    Friend WithEvents TBreceiveEmail As System.Windows.Forms.TextBox
+    Friend WithEvents gboxSendMailInterval As System.Windows.Forms.GroupBox
+    Friend WithEvents numEmail As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gboxSendMode As System.Windows.Forms.GroupBox
+    Friend WithEvents labMailStop As System.Windows.Forms.RadioButton
+    Friend WithEvents labMailSendind As System.Windows.Forms.RadioButton
+    Friend WithEvents Lab_sendEmailbody As System.Windows.Forms.Label
+    Friend WithEvents Lab_sendemailsubject As System.Windows.Forms.Label
+    Friend WithEvents gboxObjeuct As System.Windows.Forms.GroupBox
+    Friend WithEvents TBprefix As System.Windows.Forms.TextBox
+    Friend WithEvents tabCurve As System.Windows.Forms.TabPage
+    Friend WithEvents chbOuterTemp As System.Windows.Forms.CheckBox
+    Friend WithEvents chbInnerTemp As System.Windows.Forms.CheckBox
+    Friend WithEvents radStopCurve As System.Windows.Forms.RadioButton
+    Friend WithEvents radCurve As System.Windows.Forms.RadioButton
+    Friend WithEvents AxTeeCommanderNTC1 As AxTeeChart.AxTeeCommander
+    Friend WithEvents AxTChartNTC As AxTeeChart.AxTChart
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabSetting As System.Windows.Forms.TabPage
+    Friend WithEvents gboxPlaySound As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSaveAlarm As System.Windows.Forms.Button
+    Friend WithEvents chbSoundOuter As System.Windows.Forms.CheckBox
+    Friend WithEvents chbSoundInner As System.Windows.Forms.CheckBox
+    Friend WithEvents gboxSoundOuter As System.Windows.Forms.GroupBox
+    Friend WithEvents labSoundOuterLower As System.Windows.Forms.Label
+    Friend WithEvents btnSoundOuterBrowse As System.Windows.Forms.Button
+    Friend WithEvents labSoundOuterUpper As System.Windows.Forms.Label
+    Friend WithEvents txtOuterLower As System.Windows.Forms.TextBox
+    Friend WithEvents txtSoundOuterWavePath As System.Windows.Forms.TextBox
+    Friend WithEvents txtOuterUpper As System.Windows.Forms.TextBox
+    Friend WithEvents gboxSoundInner As System.Windows.Forms.GroupBox
+    Friend WithEvents labSoundInnerLower As System.Windows.Forms.Label
+    Friend WithEvents labInnerUpper As System.Windows.Forms.Label
+    Friend WithEvents btnSoundInnerBrowse As System.Windows.Forms.Button
+    Friend WithEvents txtInnerLower As System.Windows.Forms.TextBox
+    Friend WithEvents txtSoundInnerWavPath As System.Windows.Forms.TextBox
+    Friend WithEvents txtInnerUpper As System.Windows.Forms.TextBox
+    Friend WithEvents chbLanguageSet As System.Windows.Forms.GroupBox
+    Friend WithEvents cboLuangeSet As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents gboxCompensation As System.Windows.Forms.GroupBox
+    Friend WithEvents btnWriteType As System.Windows.Forms.Button
+    Friend WithEvents labCpOuter As System.Windows.Forms.Label
+    Friend WithEvents labCpInner As System.Windows.Forms.Label
+    Friend WithEvents txtCalibrationNTC As System.Windows.Forms.TextBox
+    Friend WithEvents txtCalibrationInner As System.Windows.Forms.TextBox
+    Friend WithEvents btnSettingOK As System.Windows.Forms.Button
+    Friend WithEvents gboxReadingInterval As System.Windows.Forms.GroupBox
+    Friend WithEvents numReadingInterval As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gboxUnit As System.Windows.Forms.GroupBox
+    Friend WithEvents RabC As System.Windows.Forms.RadioButton
+    Friend WithEvents RabF As System.Windows.Forms.RadioButton
+    Friend WithEvents tabShowData As System.Windows.Forms.TabPage
+    Friend WithEvents labPerFile As System.Windows.Forms.Label
+    Friend WithEvents cboLogCount As System.Windows.Forms.ComboBox
+    Friend WithEvents labLogItems As System.Windows.Forms.Label
+    Friend WithEvents btnSelecDir As System.Windows.Forms.Button
+    Friend WithEvents txtSaveDir As System.Windows.Forms.TextBox
+    Friend WithEvents btnShowExcel As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents RBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents tabAbout As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents labVision As System.Windows.Forms.Label
+    Friend WithEvents gboxDevice As System.Windows.Forms.GroupBox
+    Friend WithEvents cb_COM As System.Windows.Forms.ComboBox
+    Friend WithEvents Timer_email As System.Windows.Forms.Timer
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Lab_NTC As System.Windows.Forms.Label
+    Friend WithEvents gboxOuter As System.Windows.Forms.GroupBox
+    Friend WithEvents labNTCAvg As System.Windows.Forms.Label
+    Friend WithEvents labNTCMin As System.Windows.Forms.Label
+    Friend WithEvents labNTCMax As System.Windows.Forms.Label
+    Friend WithEvents GBSelect As System.Windows.Forms.GroupBox
+    Friend WithEvents rabAll As System.Windows.Forms.RadioButton
+    Friend WithEvents rabInner As System.Windows.Forms.RadioButton
+    Friend WithEvents rabOuter As System.Windows.Forms.RadioButton
+    Friend WithEvents TimerRecord As System.Windows.Forms.Timer
+    Friend WithEvents labTestVolt As System.Windows.Forms.Label
+    Friend WithEvents labTestR As System.Windows.Forms.Label
+    Friend WithEvents labChangeGain As System.Windows.Forms.Label
+    Friend WithEvents chbManulGain As System.Windows.Forms.CheckBox
+    Friend WithEvents gboxTestGain As System.Windows.Forms.GroupBox
+    Friend WithEvents rabGain128 As System.Windows.Forms.RadioButton
+    Friend WithEvents rabGain64 As System.Windows.Forms.RadioButton
+    Friend WithEvents rabGain32 As System.Windows.Forms.RadioButton
+    Friend WithEvents rabGain16 As System.Windows.Forms.RadioButton
+    Friend WithEvents rabGain8 As System.Windows.Forms.RadioButton
+    Friend WithEvents rabGain4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rabGain2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rabGain1 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtI1 As System.Windows.Forms.TextBox
+    Friend WithEvents btnSetCalibration As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents labCheckVolit As System.Windows.Forms.Label
+    Friend WithEvents labResualtVolt As System.Windows.Forms.Label
+    Friend WithEvents timerChangeGain As System.Windows.Forms.Timer
+    Friend WithEvents labMessage As System.Windows.Forms.Label
+    Friend WithEvents EProvider As System.Windows.Forms.ErrorProvider
 End Class
