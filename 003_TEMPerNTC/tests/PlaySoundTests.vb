@@ -1,0 +1,20 @@
+Public Class PlaySoundTests
+
+    <Fact>
+    Public Sub PlaysAnExistingFileAndOnlyReportsAMissingOne()
+        Dim wav As String = Path.Combine(Application.StartupPath, "alarm.wav")
+        File.WriteAllBytes(wav, New Byte(43) {})
+        Dim output As New StringWriter()
+        Dim console As TextWriter = System.Console.Out
+        System.Console.SetOut(output)
+        Try
+            Dim sound As New PlaySound()
+            sound.play(wav)
+            sound.play(Path.Combine(Application.StartupPath, "missing.wav"))
+        Finally
+            System.Console.SetOut(console)
+            File.Delete(wav)
+        End Try
+        Assert.Equal("file " & Path.Combine(Application.StartupPath, "missing.wav") & "is not exists" & Environment.NewLine, output.ToString())
+    End Sub
+End Class
