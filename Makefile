@@ -9,7 +9,8 @@ export MONO_IOMAP = all
 
 build:
 	dotnet build TEMPerNTC.slnx -c Release
-	for dir in $(APP) 003_TEMPerNTC/tests/$(OUT); do gcc -shared -fPIC -o $$dir/libwinmm.so stubs/winmm/winmm.c || exit 1; done
+	gcc -shared -fPIC -o $(APP)/libwinmm.so stubs/winmm/winmm.c
+	cp $(APP)/libwinmm.so 003_TEMPerNTC/tests/$(OUT)/
 
 # -noshadow keeps the test assemblies where they are, so that Mono finds libwinmm.so beside them.
 test: build

@@ -3,6 +3,7 @@ Public Class PlaySoundTests
     <Fact>
     Public Sub PlaysAnExistingFileAndOnlyReportsAMissingOne()
         Dim wav As String = Path.Combine(Application.StartupPath, "alarm.wav")
+        Dim missing As String = Path.Combine(Application.StartupPath, "missing.wav")
         File.WriteAllBytes(wav, New Byte(43) {})
         Dim output As New StringWriter()
         Dim console As TextWriter = System.Console.Out
@@ -10,11 +11,11 @@ Public Class PlaySoundTests
         Try
             Dim sound As New PlaySound()
             sound.play(wav)
-            sound.play(Path.Combine(Application.StartupPath, "missing.wav"))
+            sound.play(missing)
         Finally
             System.Console.SetOut(console)
             File.Delete(wav)
         End Try
-        Assert.Equal("file " & Path.Combine(Application.StartupPath, "missing.wav") & "is not exists" & Environment.NewLine, output.ToString())
+        Assert.Equal("file " & missing & "is not exists" & Environment.NewLine, output.ToString())
     End Sub
 End Class
