@@ -56,7 +56,7 @@ Public Class LanguageSwitch
         Dim rootNode As XmlNode = xmlDoc.DocumentElement
         Dim childNode As XmlNode = rootNode.SelectSingleNode("DefaultLanguage")
 
-        Dim defaultLanguage As String = childNode.ToString
+        Dim defaultLanguage As String = ""
         If childNode.InnerText <> "" Then
             defaultLanguage = childNode.InnerText
         End If
@@ -81,7 +81,7 @@ Public Class LanguageSwitch
 
     ''' <summary>
     ''' Maps control names to captions for one form. When no file exists for lang, the English
-    ''' reader is opened but never loaded, so the table comes back empty.
+    ''' file is read instead. An entry that repeats a name or has no text is skipped.
     ''' </summary>
     Private Shared Function ReadResource(ByVal frmName As String, ByVal lang As String) As Hashtable
         Dim language_Htable As New Hashtable
@@ -92,27 +92,25 @@ Public Class LanguageSwitch
             xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_English.xml") With {.XmlResolver = Nothing}
         Else
             xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_" + lang + ".xml") With {.XmlResolver = Nothing}
-            Dim xmlDoc As New XmlDocument
-            xmlDoc.Load(xmlr)
-            Dim rootNode As XmlNode = xmlDoc.DocumentElement
-            ' Name is a child element here, not an attribute. frmName must not contain a single
-            ' quote, because it is placed inside a quoted XPath literal.
-            Dim childNodes As XmlNodeList = rootNode.SelectNodes("Form[Name='" + frmName + "']/Controls/Control")
-            Dim childNode As XmlNode
-            For Each childNode In childNodes
-                Try
-                    Dim strKey As XmlNode = childNode.SelectSingleNode("@name")
-                    Dim strValue As XmlNode = childNode.SelectSingleNode("@text")
-                    If strKey.InnerText <> "" Then
-                        ' A repeated name makes Add throw ArgumentException, and only
-                        ' FormatException is caught here.
-                        language_Htable.Add(strKey.InnerText, strValue.InnerText)
-                    End If
-                Catch e As FormatException
-                    Console.WriteLine(e.ToString())
-                End Try
-            Next
         End If
+        Dim xmlDoc As New XmlDocument
+        xmlDoc.Load(xmlr)
+        Dim rootNode As XmlNode = xmlDoc.DocumentElement
+        ' Name is a child element here, not an attribute. frmName must not contain a single
+        ' quote, because it is placed inside a quoted XPath literal.
+        Dim childNodes As XmlNodeList = rootNode.SelectNodes("Form[Name='" + frmName + "']/Controls/Control")
+        Dim childNode As XmlNode
+        For Each childNode In childNodes
+            Try
+                Dim strKey As XmlNode = childNode.SelectSingleNode("@name")
+                Dim strValue As XmlNode = childNode.SelectSingleNode("@text")
+                If strKey.InnerText <> "" Then
+                    language_Htable.Add(strKey.InnerText, strValue.InnerText)
+                End If
+            Catch e As Exception
+                Console.WriteLine(e.ToString())
+            End Try
+        Next
         xmlr.Close()
         Return language_Htable
     End Function
@@ -128,23 +126,23 @@ Public Class LanguageSwitch
             xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_English.xml") With {.XmlResolver = Nothing}
         Else
             xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_" + lang + ".xml") With {.XmlResolver = Nothing}
-            Dim xmlDoc As New XmlDocument
-            xmlDoc.Load(xmlr)
-            Dim rootNode As XmlNode = xmlDoc.DocumentElement
-            Dim childNodes As XmlNodeList = rootNode.SelectNodes("ShowText[Name='" + frmName + "']/Items/Item")
-            Dim childNode As XmlNode
-            For Each childNode In childNodes
-                Try
-                    Dim strKey As XmlNode = childNode.SelectSingleNode("@name")
-                    Dim strValue As XmlNode = childNode.SelectSingleNode("@text")
-                    If strKey.InnerText <> "" Then
-                        language_Htable.Add(strKey.InnerText, strValue.InnerText)
-                    End If
-                Catch e As FormatException
-                    Console.WriteLine(e.ToString())
-                End Try
-            Next
         End If
+        Dim xmlDoc As New XmlDocument
+        xmlDoc.Load(xmlr)
+        Dim rootNode As XmlNode = xmlDoc.DocumentElement
+        Dim childNodes As XmlNodeList = rootNode.SelectNodes("ShowText[Name='" + frmName + "']/Items/Item")
+        Dim childNode As XmlNode
+        For Each childNode In childNodes
+            Try
+                Dim strKey As XmlNode = childNode.SelectSingleNode("@name")
+                Dim strValue As XmlNode = childNode.SelectSingleNode("@text")
+                If strKey.InnerText <> "" Then
+                    language_Htable.Add(strKey.InnerText, strValue.InnerText)
+                End If
+            Catch e As Exception
+                Console.WriteLine(e.ToString())
+            End Try
+        Next
         xmlr.Close()
         Return language_Htable
     End Function
@@ -197,8 +195,7 @@ Public Class LanguageSwitch
 
 
     ''' <summary>
-    ''' Below the top level, TabPage is descended but TabControl is not. Tab pages are reached only
-    ''' when their TabControl sits directly on the form.
+    ''' Below the top level, Panel, GroupBox, TabControl and TabPage are descended.
     ''' </summary>
     Private Shared Sub GetSubControls(ByVal controls As Control.ControlCollection, ByVal Htable As Hashtable)
         For Each searchControl As System.Windows.Forms.Control In controls
@@ -207,6 +204,8 @@ Public Class LanguageSwitch
             ElseIf searchControl.GetType.ToString() = "System.Windows.Forms.GroupBox" Then
                 GetSubControls(searchControl.Controls, Htable)
             ElseIf searchControl.GetType.ToString() = "System.Windows.Forms.TabPage" Then
+                GetSubControls(searchControl.Controls, Htable)
+            ElseIf searchControl.GetType.ToString() = "System.Windows.Forms.TabControl" Then
                 GetSubControls(searchControl.Controls, Htable)
             End If
 

@@ -1,5 +1,5 @@
 ' The forms share languageConfig/ and My.Settings, so the tests run one at a time; each puts
-' back LanguageDefine.xml, AppConfig.xml and the first-run setting.
+' back LanguageDefine.xml, AppConfig.xml, AppResource_Chinese.xml and the first-run setting.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class LanguageTests
@@ -8,11 +8,13 @@ Public Class LanguageTests
     Private ReadOnly configDir As String = Path.Combine(Application.StartupPath, "languageConfig")
     Private ReadOnly languageDefine As String = File.ReadAllText(Path.Combine(configDir, "LanguageDefine.xml"))
     Private ReadOnly appConfig As String = File.ReadAllText(Path.Combine(configDir, "AppConfig.xml"))
+    Private ReadOnly chinese As String = File.ReadAllText(Path.Combine(configDir, "AppResource_Chinese.xml"))
     Private ReadOnly firstRun As Boolean = My.Settings.firstRunProgramer
 
     Public Sub Dispose() Implements IDisposable.Dispose
         File.WriteAllText(Path.Combine(configDir, "LanguageDefine.xml"), languageDefine)
         File.WriteAllText(Path.Combine(configDir, "AppConfig.xml"), appConfig)
+        File.WriteAllText(Path.Combine(configDir, "AppResource_Chinese.xml"), chinese)
         My.Settings.firstRunProgramer = firstRun
         My.Settings.Save()
     End Sub
@@ -38,12 +40,34 @@ Public Class LanguageTests
             Assert.Equal("还原", form.RestoreToolStripMenuItem.Text)
             Assert.Equal("退出", form.ExitToolStripMenuItem.Text)
         End Using
+
+        ' An entry with no text, or one that repeats a name, is skipped and the rest still apply.
+        File.WriteAllText(Path.Combine(configDir, "AppResource_Chinese.xml"), chinese _
+            .Replace("<Control name=""BtnExit"" text=""退出"" />", "<Control name=""BtnExit"" /><Control name=""BtnExit"" text=""退出"" /><Control name=""BtnExit"" text=""离开"" />") _
+            .Replace("<Item name=""No"" text=""序号"" />", "<Item name=""No"" /><Item name=""No"" text=""序号"" /><Item name=""No"" text=""编号"" />"))
+        Using form As FormMain = ShowMainWindow()
+            Assert.Equal("退出", form.BtnExit.Text)
+            Assert.Equal("设置", form.tabSetting.Text)
+            Assert.Equal("序号", form.No.HeaderText)
+            Assert.Equal("退出", form.ExitToolStripMenuItem.Text)
+        End Using
     End Sub
 
     <Fact>
-    Public Sub LanguageWithNoFileLeavesTheCaptionsAsDesigned()
+    Public Sub LanguageWithNoFileTakesTheEnglishCaptions()
         LanguageSwitch.WriteDefaultLanguage("French")
         Using form As FormMain = ShowMainWindow()
+            Assert.Equal("Exit", form.BtnExit.Text)
+            Assert.Equal("Alarm Sound", form.gboxPlaySound.Text)
+            Assert.Equal("No.", form.No.HeaderText)
+            Assert.Equal("restore", form.RestoreToolStripMenuItem.Text)
+        End Using
+
+        ' Picked after another language, it puts the English file's captions back.
+        File.WriteAllText(Path.Combine(configDir, "AppConfig.xml"), appConfig.Replace("</LanguageList>", "<Item Language=""Français"" value=""French"" /></LanguageList>"))
+        LanguageSwitch.WriteDefaultLanguage("Chinese")
+        Using form As FormMain = ShowMainWindow()
+            form.cboLuangeSet.SelectedValue = "French"
             Assert.Equal("Exit", form.BtnExit.Text)
             Assert.Equal("Alarm Sound", form.gboxPlaySound.Text)
             Assert.Equal("No.", form.No.HeaderText)
