@@ -53,14 +53,18 @@ Public Class LanguageTests
         End Using
     End Sub
 
+    Private Shared Sub AssertEnglishCaptions(ByVal form As FormMain)
+        Assert.Equal("Exit", form.BtnExit.Text)
+        Assert.Equal("Alarm Sound", form.gboxPlaySound.Text)
+        Assert.Equal("No.", form.No.HeaderText)
+        Assert.Equal("restore", form.RestoreToolStripMenuItem.Text)
+    End Sub
+
     <Fact>
     Public Sub LanguageWithNoFileTakesTheEnglishCaptions()
         LanguageSwitch.WriteDefaultLanguage("French")
         Using form As FormMain = ShowMainWindow()
-            Assert.Equal("Exit", form.BtnExit.Text)
-            Assert.Equal("Alarm Sound", form.gboxPlaySound.Text)
-            Assert.Equal("No.", form.No.HeaderText)
-            Assert.Equal("restore", form.RestoreToolStripMenuItem.Text)
+            AssertEnglishCaptions(form)
         End Using
 
         ' Picked after another language, it puts the English file's captions back.
@@ -68,10 +72,7 @@ Public Class LanguageTests
         LanguageSwitch.WriteDefaultLanguage("Chinese")
         Using form As FormMain = ShowMainWindow()
             form.cboLuangeSet.SelectedValue = "French"
-            Assert.Equal("Exit", form.BtnExit.Text)
-            Assert.Equal("Alarm Sound", form.gboxPlaySound.Text)
-            Assert.Equal("No.", form.No.HeaderText)
-            Assert.Equal("restore", form.RestoreToolStripMenuItem.Text)
+            AssertEnglishCaptions(form)
         End Using
     End Sub
 
