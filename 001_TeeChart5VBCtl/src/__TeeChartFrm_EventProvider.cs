@@ -13,12 +13,10 @@ namespace TeeChart5VBCtl
 
 		private void Init()
 		{
-			System.Runtime.InteropServices.ComTypes.IConnectionPoint tp = null;
 			// FindConnectionPoint takes the IID of the outgoing interface, passed by ref as its
 			// signature requires.
-			System.Guid tmp = new System.Guid(new byte[] { 165, 222, 124, 169, 140, 36, 214, 17, 149, 157, 0, 96, 8, 167, 238, 212 });
-			m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out tp);
-			m_ConnectionPoint = (IConnectionPoint) tp;
+			System.Guid eventInterfaceId = typeof(__TeeChartFrm).GUID;
+			m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out m_ConnectionPoint);
 			// The sink list is created here, so it is null until Init runs.
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
