@@ -1,6 +1,6 @@
 namespace TeeChart5VBCtl
 {
-    [global::System.Runtime.InteropServices.TypeLibType(((short)(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)))]
+    [global::System.Runtime.InteropServices.TypeLibType(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [global::System.Runtime.InteropServices.ClassInterface(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     public sealed class __TeeChartFrm_SinkHelper : global::TeeChart5VBCtl.__TeeChartFrm
     {
