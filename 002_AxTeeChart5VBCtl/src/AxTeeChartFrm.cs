@@ -60,8 +60,7 @@ namespace AxTeeChart5VBCtl
 			{
 				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MyStreamChart", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			object retVal = ocx.MyStreamChart(outputType);
-			return retVal;
+			return ocx.MyStreamChart(outputType);
 		}
 		
 		protected override void CreateSink()
@@ -73,7 +72,7 @@ namespace AxTeeChart5VBCtl
 				// the sink.
 				this.cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(TeeChart5VBCtl.__TeeChartFrm));
 			}
-			catch (System.Exception ex__)
+			catch (System.Exception)
 			{
 			}
 		}
@@ -85,7 +84,7 @@ namespace AxTeeChart5VBCtl
 				// Releases the connection made in CreateSink.
 				this.cookie.Disconnect();
 			}
-			catch (System.Exception ex__)
+			catch (System.Exception)
 			{
 			}
 		}
@@ -98,7 +97,7 @@ namespace AxTeeChart5VBCtl
 				// InvalidActiveXStateException.
 				this.ocx = ((TeeChart5VBCtl._TeeChartFrm)(this.GetOcx()));
 			}
-			catch (System.Exception ex__)
+			catch (System.Exception)
 			{
 			}
 		}
