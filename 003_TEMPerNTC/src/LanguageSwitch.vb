@@ -13,14 +13,14 @@ Public Class LanguageSwitch
     ''' an empty Language attribute are left out.
     ''' </summary>
     Public Shared Function GetLanguageList() As DataTable
-        Dim languageView As New DataTable("dtLanguageList")
-        languageView.Columns.Add("languageName", GetType(System.String))
-        languageView.Columns.Add("languageValue", GetType(System.String))
+        Dim languageList As New DataTable("dtLanguageList")
+        languageList.Columns.Add("languageName", GetType(System.String))
+        languageList.Columns.Add("languageValue", GetType(System.String))
 
         Dim xmlr As XmlReader = Nothing
-        Dim filename As String = Application.StartupPath
+        Dim startupPath As String = Application.StartupPath
         ' With no XmlResolver, DTDs and external references named in the file are not fetched.
-        xmlr = New XmlTextReader(filename + "\languageConfig\AppConfig.xml") With {.XmlResolver = Nothing}
+        xmlr = New XmlTextReader(startupPath + "\languageConfig\AppConfig.xml") With {.XmlResolver = Nothing}
 
         Dim xmlDoc As New XmlDocument
         xmlDoc.Load(xmlr)
@@ -35,7 +35,7 @@ Public Class LanguageSwitch
                 Dim nameValue As XmlNode = childNode.SelectSingleNode("@value")
 
                 If languageName.InnerText <> "" Then
-                    languageView.Rows.Add(New Object() {languageName.InnerText, nameValue.InnerText})
+                    languageList.Rows.Add(New Object() {languageName.InnerText, nameValue.InnerText})
                 End If
             Catch e As FormatException
                 Console.WriteLine(e.ToString())
@@ -43,13 +43,13 @@ Public Class LanguageSwitch
         Next
 
         xmlr.Close()
-        Return languageView
+        Return languageList
     End Function
 
     Public Shared Function ReadDefaultLanguage() As String
         Dim xmlr As Object
-        Dim filename As String = Application.StartupPath
-        xmlr = New XmlTextReader(filename + "\languageConfig/LanguageDefine.xml") With {.XmlResolver = Nothing}
+        Dim startupPath As String = Application.StartupPath
+        xmlr = New XmlTextReader(startupPath + "\languageConfig/LanguageDefine.xml") With {.XmlResolver = Nothing}
         Dim xmlDoc As New XmlDocument
         xmlDoc.Load(xmlr)
 
@@ -70,13 +70,13 @@ Public Class LanguageSwitch
     ''' DefaultLanguage column. DataSet.WriteXml rewrites the whole file in its own layout.
     ''' </summary>
     Public Shared Sub WriteDefaultLanguage(ByVal lang As String)
-        Dim filename As String = Application.StartupPath
+        Dim startupPath As String = Application.StartupPath
         Dim languageDefineDs As New DataSet
-        languageDefineDs.ReadXml(filename + "\languageConfig/LanguageDefine.xml")
+        languageDefineDs.ReadXml(startupPath + "\languageConfig/LanguageDefine.xml")
         Dim languageDefineDt As DataTable = languageDefineDs.Tables("Language")
         languageDefineDt.Rows(0)("DefaultLanguage") = lang
         languageDefineDs.AcceptChanges()
-        languageDefineDs.WriteXml(filename + "\languageConfig/LanguageDefine.xml")
+        languageDefineDs.WriteXml(startupPath + "\languageConfig/LanguageDefine.xml")
     End Sub
 
     ''' <summary>
@@ -86,12 +86,12 @@ Public Class LanguageSwitch
     Private Shared Function ReadResource(ByVal frmName As String, ByVal lang As String) As Hashtable
         Dim language_Htable As New Hashtable
         Dim xmlr As XmlReader = Nothing
-        Dim filename As String = Application.StartupPath
-        Dim file2 As New System.IO.FileInfo(filename + "\languageConfig/AppResource_" + lang + ".xml")
-        If file2.Exists = False Then
-            xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_English.xml") With {.XmlResolver = Nothing}
+        Dim startupPath As String = Application.StartupPath
+        Dim languageFile As New System.IO.FileInfo(startupPath + "\languageConfig/AppResource_" + lang + ".xml")
+        If languageFile.Exists = False Then
+            xmlr = New XmlTextReader(startupPath + "\languageConfig/AppResource_English.xml") With {.XmlResolver = Nothing}
         Else
-            xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_" + lang + ".xml") With {.XmlResolver = Nothing}
+            xmlr = New XmlTextReader(startupPath + "\languageConfig/AppResource_" + lang + ".xml") With {.XmlResolver = Nothing}
         End If
         Dim xmlDoc As New XmlDocument
         xmlDoc.Load(xmlr)
@@ -102,10 +102,10 @@ Public Class LanguageSwitch
         Dim childNode As XmlNode
         For Each childNode In childNodes
             Try
-                Dim strKey As XmlNode = childNode.SelectSingleNode("@name")
-                Dim strValue As XmlNode = childNode.SelectSingleNode("@text")
-                If strKey.InnerText <> "" Then
-                    language_Htable.Add(strKey.InnerText, strValue.InnerText)
+                Dim nameAttribute As XmlNode = childNode.SelectSingleNode("@name")
+                Dim textAttribute As XmlNode = childNode.SelectSingleNode("@text")
+                If nameAttribute.InnerText <> "" Then
+                    language_Htable.Add(nameAttribute.InnerText, textAttribute.InnerText)
                 End If
             Catch e As Exception
                 Console.WriteLine(e.ToString())
@@ -119,13 +119,13 @@ Public Class LanguageSwitch
     Public Shared Function ReadShowTextResource(ByVal frmName As String, ByVal lang As String) As Hashtable
         Dim language_Htable As New Hashtable()
         Dim xmlr As XmlReader = Nothing
-        Dim filename As String = Application.StartupPath
-        Dim file2 As New System.IO.FileInfo(filename + "\languageConfig/AppResource_" + lang + ".xml")
+        Dim startupPath As String = Application.StartupPath
+        Dim languageFile As New System.IO.FileInfo(startupPath + "\languageConfig/AppResource_" + lang + ".xml")
 
-        If file2.Exists = False Then
-            xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_English.xml") With {.XmlResolver = Nothing}
+        If languageFile.Exists = False Then
+            xmlr = New XmlTextReader(startupPath + "\languageConfig/AppResource_English.xml") With {.XmlResolver = Nothing}
         Else
-            xmlr = New XmlTextReader(filename + "\languageConfig/AppResource_" + lang + ".xml") With {.XmlResolver = Nothing}
+            xmlr = New XmlTextReader(startupPath + "\languageConfig/AppResource_" + lang + ".xml") With {.XmlResolver = Nothing}
         End If
         Dim xmlDoc As New XmlDocument
         xmlDoc.Load(xmlr)
@@ -134,10 +134,10 @@ Public Class LanguageSwitch
         Dim childNode As XmlNode
         For Each childNode In childNodes
             Try
-                Dim strKey As XmlNode = childNode.SelectSingleNode("@name")
-                Dim strValue As XmlNode = childNode.SelectSingleNode("@text")
-                If strKey.InnerText <> "" Then
-                    language_Htable.Add(strKey.InnerText, strValue.InnerText)
+                Dim nameAttribute As XmlNode = childNode.SelectSingleNode("@name")
+                Dim textAttribute As XmlNode = childNode.SelectSingleNode("@text")
+                If nameAttribute.InnerText <> "" Then
+                    language_Htable.Add(nameAttribute.InnerText, textAttribute.InnerText)
                 End If
             Catch e As Exception
                 Console.WriteLine(e.ToString())
