@@ -47,7 +47,7 @@ Public Class LanguageSwitch
     End Function
 
     Public Shared Function ReadDefaultLanguage() As String
-        Dim xmlr As Object
+        Dim xmlr As XmlReader
         Dim startupPath As String = Application.StartupPath
         xmlr = New XmlTextReader(startupPath + "\languageConfig/LanguageDefine.xml") With {.XmlResolver = Nothing}
         Dim xmlDoc As New XmlDocument
@@ -154,14 +154,11 @@ Public Class LanguageSwitch
     ''' </summary>
     Public Shared Sub getNames(ByVal form As Form, ByVal language As String)
         Dim ht As Hashtable = ReadResource(form.Name, language)
-        Dim searchControls As Control.ControlCollection
-
-        searchControls = form.Controls
 
         ' The first exception ends the whole loop, so the remaining controls keep their current
         ' text.
         Try
-            For Each searchControl As System.Windows.Forms.Control In searchControls
+            For Each searchControl As System.Windows.Forms.Control In form.Controls
                 If searchControl.GetType.ToString() = "System.Windows.Forms.Panel" Then
                     GetSubControls(searchControl.Controls, ht)
                 ElseIf searchControl.GetType.ToString() = "System.Windows.Forms.GroupBox" Then
